@@ -77,10 +77,9 @@ Partial Public Class FrmH2182MT_カレンダー
     Public mint締日 As Integer
     Public mintPType As Integer
     ''' <summary>
-    ''' Because the event is Private, only code inside this class can raise it or attach handlers to
-    ''' it.
+    ''' Raised for F5, F6 and F7; the host form attaches its handler to it, so the event is Public.
     ''' </summary>
-    Private Event Frmプリント範囲_Out As Frmプリント範囲_OutEventHandler 'Frmブリント範囲アウトイベント
+    Public Event Frmプリント範囲_Out As Frmプリント範囲_OutEventHandler 'Frmブリント範囲アウトイベント
 
     '20150212
 

@@ -268,6 +268,8 @@ Public Class mFrmH2182MT
 
         'Xmlファイル読み込み
         subXml_画面定義_Read()
+        ' A definition file that can't be read has closed this form: nothing more to load.
+        If IsDisposed Then Exit Sub
 
         'クリア
         gobjSystm.subシステム_Clear_All()
@@ -294,6 +296,8 @@ Public Class mFrmH2182MT
     Private Sub FrmH2182MT_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
         'イベントの設定
         Dim intI As Integer
+        ' Closed during Load (see subXml_画面定義_Read): the range form isn't opened.
+        If IsDisposed Then Exit Sub
         ' Handlers are added in Shown. Frmカレンダー's Frmプリント範囲_Out also goes to gFrmプリント範囲_Out, so
         ' its function keys run the same code as the range form's.
         With gFrmプリント範囲
@@ -2054,10 +2058,10 @@ Public Class mFrmH2182MT
                     .CntFP.cntsubFP_Disp(C_F終了)
                 Case C_F終了
                     ' The staff number is copied back before closing, so FormClosed writes the
-                    ' current one.
+                    ' current one. This form closes itself in Shown once the range form's dialog
+                    ' has returned.
                     glngIni担当者 = .glngIni担当者
                     .Close()
-                    Me.Close()
                 Case C_F印刷
                     ' The active window is captured before the report form opens. gintPrintType is
                     ' 1 for display, 2 for immediate print and 3 for PDF.

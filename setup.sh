@@ -1,0 +1,15 @@
+#!/usr/bin/env bash
+# Installs what H2182MT needs to build, run and be tested here (Mono, libgdiplus, Shift_JIS,
+# Xvfb, fonts, PostgreSQL) when missing, then starts the database and loads it.
+set -euo pipefail
+cd "$(dirname "$0")"
+need=()
+command -v mono >/dev/null || need+=(mono-devel libgdiplus)
+[ -n "$(ls /usr/lib/mono/gac/I18N.CJK 2>/dev/null)" ] || need+=(libmono-i18n-cjk4.0-cil)
+command -v xvfb-run >/dev/null || need+=(xvfb xauth)
+[ -n "$(fc-list 2>/dev/null | grep -i 'Noto Sans CJK')" ] || need+=(fonts-noto-cjk)
+if [ ${#need[@]} -gt 0 ]; then
+  apt-get update
+  DEBIAN_FRONTEND=noninteractive apt-get install -y "${need[@]}"
+fi
+bash src/db/setup.sh

@@ -1,0 +1,85 @@
+Imports System.Drawing.Printing
+Imports System.IO
+Imports PdfSharp.Drawing
+Imports PdfSharp.Pdf
+
+''' <summary>
+''' The report: one landscape page holding the screen image ScreenImage.bmp scaled to fit (a blank
+''' page when there is none). gintPrintType 1 shows it in a print preview, 2 prints it at once to
+''' gstrPrinterNm (the default printer when empty), 3 writes it as a PDF to
+''' gobjCommDB.mstrCSV_Write_File_Name.
+''' </summary>
+Public Class mFrmRptPrint
+    Inherits Form
+
+    Private ReadOnly mDoc As New PrintDocument
+
+    Public Sub New()
+        Text = "印刷プレビュー"
+        WindowState = FormWindowState.Maximized
+        KeyPreview = True
+        mDoc.DefaultPageSettings.Landscape = True
+        AddHandler mDoc.PrintPage, AddressOf Doc_PrintPage
+    End Sub
+
+    ''' <summary>Where subScreenImage_Get saves the screen image.</summary>
+    Private Function FncImageFile() As String
+        If gobjCommDB.gintSYS_TYPE = 0 Then Return "ScreenImage.bmp"
+        Return Path.Combine("LOCALUSER", gobjCommDB.gstrUSER_ID, "ScreenImage.bmp")
+    End Function
+
+    ''' <summary>The image's rectangle inside the bounds, scaled to fit and centred.</summary>
+    Private Shared Function FncFit(ByVal sngImgW As Single, ByVal sngImgH As Single, ByVal bounds As RectangleF) As RectangleF
+        Dim sngScale As Single = Math.Min(bounds.Width / sngImgW, bounds.Height / sngImgH)
+        Dim sngW As Single = sngImgW * sngScale
+        Dim sngH As Single = sngImgH * sngScale
+        Return New RectangleF(bounds.X + (bounds.Width - sngW) / 2, bounds.Y + (bounds.Height - sngH) / 2, sngW, sngH)
+    End Function
+
+    Private Sub Doc_PrintPage(sender As Object, e As PrintPageEventArgs)
+        If File.Exists(FncImageFile()) Then
+            Using img As Image = Image.FromFile(FncImageFile())
+                e.Graphics.DrawImage(img, FncFit(img.Width, img.Height, e.MarginBounds))
+            End Using
+        End If
+        e.HasMorePages = False
+    End Sub
+
+    Private Sub subPDF出力()
+        Using pdf As New PdfDocument
+            Dim page As PdfPage = pdf.AddPage()
+            page.Orientation = PdfSharp.PageOrientation.Landscape
+            If File.Exists(FncImageFile()) Then
+                Using gfx As XGraphics = XGraphics.FromPdfPage(page), img As XImage = XImage.FromFile(FncImageFile())
+                    Dim margin As Double = 36
+                    Dim rect As RectangleF = FncFit(img.PixelWidth, img.PixelHeight,
+                        New RectangleF(CSng(margin), CSng(margin), CSng(page.Width.Point - margin * 2), CSng(page.Height.Point - margin * 2)))
+                    gfx.DrawImage(img, New XRect(rect.X, rect.Y, rect.Width, rect.Height))
+                End Using
+            End If
+            pdf.Save(gobjCommDB.mstrCSV_Write_File_Name)
+        End Using
+    End Sub
+
+    Protected Overrides Sub OnLoad(e As EventArgs)
+        MyBase.OnLoad(e)
+        Select Case gintPrintType
+            Case 1
+                Controls.Add(New PrintPreviewControl With {.Document = mDoc, .Dock = DockStyle.Fill, .Zoom = 0.6})
+            Case 2
+                If Len(Trim(gstrPrinterNm)) > 0 Then mDoc.PrinterSettings.PrinterName = gstrPrinterNm
+                mDoc.PrintController = New StandardPrintController
+                mDoc.Print()
+                BeginInvoke(New MethodInvoker(AddressOf Close))
+            Case 3
+                subPDF出力()
+                BeginInvoke(New MethodInvoker(AddressOf Close))
+        End Select
+    End Sub
+
+    Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+        MyBase.OnKeyDown(e)
+        If e.KeyCode = Keys.F1 OrElse e.KeyCode = Keys.Escape Then Close()
+    End Sub
+
+End Class
