@@ -14,8 +14,11 @@ Partial Public Class FrmH2182MT_カレンダー
     '############################################################################################
 
     '売上データの取得
-    Private Sub FrmH2182MT_カレンダー_Shown(sender As Object, e As System.EventArgs) Handles MyBase.Shown
+    ' The same form is shown again for every run, and Shown comes only the first time: the
+    ' calendar is filled each time it becomes visible.
+    Private Sub FrmH2182MT_カレンダー_Shown(sender As Object, e As System.EventArgs) Handles MyBase.VisibleChanged
         Dim mintLOOP As Integer
+        If Not Visible Then Exit Sub
         Call CntHP.mcntHP_Init()    'ヘッダー初期化
         Call CntFP.mcntFP_Init()    'フッター初期化
         '日付＝ヘッダにパス

@@ -4,13 +4,13 @@ Imports System.Threading
 
 ''' <summary>
 ''' Starts the program as its Main does, on a thread of its own with a message loop, and drives it
-''' with steps run from a timer: each step is tried on every tick until it returns True. Message
+''' with steps run from a timer: each step waits for its condition, then runs its action. Message
 ''' boxes that come up are recorded and closed.
 ''' </summary>
 Public Class ProgramRunner
 
     Public ReadOnly Messages As New List(Of String)
-    Private ReadOnly mSteps As New Queue(Of Func(Of Boolean))
+    Private ReadOnly mSteps As New Queue(Of KeyValuePair(Of Func(Of Boolean), Action))
     Private mError As Exception
     Private mintMessagesRead As Integer
 
@@ -26,18 +26,17 @@ Public Class ProgramRunner
         End Get
     End Property
 
-    ''' <summary>Adds a step; it is retried on every tick until it returns True.</summary>
-    Public Function Then_(stepFunc As Func(Of Boolean)) As ProgramRunner
-        mSteps.Enqueue(stepFunc)
+    ''' <summary>Adds a step that waits until the condition holds.</summary>
+    Public Function Then_(condition As Func(Of Boolean)) As ProgramRunner
+        mSteps.Enqueue(New KeyValuePair(Of Func(Of Boolean), Action)(condition, Sub()
+                                                                                 End Sub))
         Return Me
     End Function
 
     ''' <summary>Adds a step that runs once.</summary>
     Public Function Do_(action As Action) As ProgramRunner
-        Return Then_(Function()
-                         action()
-                         Return True
-                     End Function)
+        mSteps.Enqueue(New KeyValuePair(Of Func(Of Boolean), Action)(Function() True, action))
+        Return Me
     End Function
 
     ''' <summary>Presses function key n on the key panel of the range screen.</summary>
@@ -47,12 +46,11 @@ Public Class ProgramRunner
 
     ''' <summary>Waits until a message box has come up and been closed, and hands on its text.</summary>
     Public Function Message(check As Action(Of String)) As ProgramRunner
-        Return Then_(Function()
-                         If Messages.Count <= mintMessagesRead Then Return False
-                         mintMessagesRead += 1
-                         check(Messages(mintMessagesRead - 1))
-                         Return True
-                     End Function)
+        Then_(Function() Messages.Count > mintMessagesRead)
+        Return Do_(Sub()
+                       mintMessagesRead += 1
+                       check(Messages(mintMessagesRead - 1))
+                   End Sub)
     End Function
 
     ''' <summary>Runs Main with fresh globals and the steps; fails on an error or after the time limit.</summary>
@@ -81,30 +79,46 @@ Public Class ProgramRunner
         tmr.Stop()
     End Sub
 
-    Private mblnBusy As Boolean
-
     Private Sub Tick(sender As Object, e As EventArgs)
-        If mblnBusy Then Exit Sub
-        mblnBusy = True
-        Try
-            For Each frm As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
-                If frm.GetType().Name = "MessageBoxForm" AndAlso frm.Visible Then
-                    Messages.Add(CStr(frm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm)))
-                    frm.Close()
-                    Exit Sub
-                End If
-            Next
-            If mError Is Nothing AndAlso mSteps.Count > 0 AndAlso mSteps.Peek()() Then mSteps.Dequeue()
-        Catch ex As Exception
-            mError = ex
-        Finally
-            mblnBusy = False
-        End Try
-        If mError IsNot Nothing Then
-            For Each frm As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
+        ' Message boxes are closed even while a step's action runs (they come up inside it).
+        For Each frm As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
+            If frm.GetType().Name = "MessageBoxForm" AndAlso frm.Visible Then
+                Messages.Add(CStr(frm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm)))
                 frm.Close()
-            Next
-        End If
+                Exit Sub
+            End If
+        Next
+        If mError IsNot Nothing OrElse mSteps.Count = 0 OrElse mblnStarting Then Exit Sub
+        Try
+            If Not mSteps.Peek().Key.Invoke() Then Exit Sub
+        Catch ex As Exception
+            Fail(ex)
+            Exit Sub
+        End Try
+        ' The action runs from a timer of its own: a dialog it opens keeps that tick on the stack,
+        ' and this timer goes on with the next steps from inside the dialog.
+        Dim action As Action = mSteps.Dequeue().Value
+        Dim once As New System.Windows.Forms.Timer With {.Interval = 1}
+        mblnStarting = True
+        AddHandler once.Tick, Sub()
+                                  once.Stop()
+                                  mblnStarting = False
+                                  Try
+                                      action()
+                                  Catch ex As Exception
+                                      Fail(ex)
+                                  End Try
+                              End Sub
+        once.Start()
+    End Sub
+
+    Private mblnStarting As Boolean
+
+    Private Sub Fail(ex As Exception)
+        If mError Is Nothing Then mError = ex
+        For Each frm As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
+            frm.Close()
+        Next
     End Sub
 
     ''' <summary>The globals as a new process has them.</summary>
