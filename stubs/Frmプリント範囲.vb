@@ -138,6 +138,7 @@ Namespace Frmプリント範囲
         Private ReadOnly mItems As New Dictionary(Of Integer, 項目Ctl)
         Private ReadOnly mGroups As New List(Of GroupBox)
         Private ReadOnly mFirstText As New Dictionary(Of TextBox, String)
+        Private ReadOnly mFirstCheck As New Dictionary(Of ButtonBase, Boolean)
 
         Public Sub New()
             KeyPreview = True
@@ -247,6 +248,12 @@ Namespace Frmプリント範囲
             For Each item As 項目Ctl In mItems.Values
                 mFirstText(item.txtFrom) = item.txtFrom.Text
                 If item.txtTo IsNot Nothing Then mFirstText(item.txtTo) = item.txtTo.Text
+            Next
+            mFirstCheck.Clear()
+            For Each gbx As GroupBox In mGroups
+                For Each ctl As Control In gbx.Controls
+                    mFirstCheck(CType(ctl, ButtonBase)) = If(TypeOf ctl Is RadioButton, CType(ctl, RadioButton).Checked, CType(ctl, CheckBox).Checked)
+                Next
             Next
         End Sub
 
@@ -358,6 +365,10 @@ Namespace Frmプリント範囲
             MyBase.OnKeyDown(e)
             If e.KeyCode >= Keys.F1 AndAlso e.KeyCode <= Keys.F12 Then
                 e.Handled = True
+                ' The field being typed in is checked before the key acts.
+                For Each item As 項目Ctl In mItems.Values
+                    If ActiveControl Is item.txtFrom OrElse ActiveControl Is item.txtTo Then sub項目Check(item)
+                Next
                 CntFP.cntFkey_Down_Chk(e.KeyCode - Keys.F1 + 1 + If(e.Shift, 12, 0))
             ElseIf e.KeyCode = Keys.Enter AndAlso TypeOf ActiveControl Is NnsTextBox.NnsTextBox Then
                 e.SuppressKeyPress = True
@@ -387,10 +398,17 @@ Namespace Frmプリント範囲
             RaiseEvent Frmプリント範囲_Out(e)
         End Sub
 
-        ''' <summary>F3: the fields back to their first values and no error.</summary>
+        ''' <summary>F3: the fields and choices back to their first values and no error.</summary>
         Private Sub sub中止()
             For Each kv As KeyValuePair(Of TextBox, String) In mFirstText
                 kv.Key.Text = kv.Value
+            Next
+            For Each kv As KeyValuePair(Of ButtonBase, Boolean) In mFirstCheck
+                If TypeOf kv.Key Is CheckBox Then
+                    CType(kv.Key, CheckBox).Checked = kv.Value
+                ElseIf kv.Value Then
+                    CType(kv.Key, RadioButton).Checked = True
+                End If
             Next
             For Each item As 項目Ctl In mItems.Values
                 item.blnErr = False
@@ -417,18 +435,21 @@ Namespace Frmプリント範囲
         End Sub
 
         Private Sub sub項目Leave(item As 項目Ctl)
-            If Not mblnChk_Cancel Then
-                sub名称表示(item)
-                item.blnErr = Not Fnc項目Check(item)
-                mblnERR_On = False
-                For Each it As 項目Ctl In mItems.Values
-                    mblnERR_On = mblnERR_On OrElse it.blnErr
-                Next
-                CntFP.mcntFPstrMsg = If(item.blnErr, Trim(gudt項目Data(item.intNo).mstrMemo1), If(mblnERR_On, CntFP.mcntFPstrMsg, ""))
-                CntFP.cntsubFP_Disp(5)
-                RaiseEvent Frmプリント範囲_TxtIn(item.intNo)
-            End If
+            If Not mblnChk_Cancel Then sub項目Check(item)
             RaiseEvent Frmプリント範囲_Lost(item.intNo)
+        End Sub
+
+        ''' <summary>Looks up the item's names and checks it; mblnERR_On tells whether any item is wrong.</summary>
+        Private Sub sub項目Check(item As 項目Ctl)
+            sub名称表示(item)
+            item.blnErr = Not Fnc項目Check(item)
+            mblnERR_On = False
+            For Each it As 項目Ctl In mItems.Values
+                mblnERR_On = mblnERR_On OrElse it.blnErr
+            Next
+            CntFP.mcntFPstrMsg = If(item.blnErr, Trim(gudt項目Data(item.intNo).mstrMemo1), If(mblnERR_On, CntFP.mcntFPstrMsg, ""))
+            CntFP.cntsubFP_Disp(5)
+            RaiseEvent Frmプリント範囲_TxtIn(item.intNo)
         End Sub
 
         Private Sub sub名称表示(item As 項目Ctl)
