@@ -2117,11 +2117,12 @@ Public Class mFrmH2182MT
     Private Sub subScreenImage_Get()
 
         ' Alt+PrintScreen puts an image of the active window on the clipboard. If no bitmap is
-        ' there, nothing is saved and an earlier ScreenImage.bmp stays.
+        ' there (or nothing at all, as under X11), nothing is saved and an earlier
+        ' ScreenImage.bmp stays.
         SendKeys.SendWait("%{PRTSC}")
 
         Dim data As IDataObject = Clipboard.GetDataObject()
-        If data.GetDataPresent(System.Windows.Forms.DataFormats.Bitmap) Then
+        If data IsNot Nothing AndAlso data.GetDataPresent(System.Windows.Forms.DataFormats.Bitmap) Then
             Dim bmp As System.Drawing.Bitmap
             bmp = data.GetData(System.Windows.Forms.DataFormats.Bitmap)
             'gintSYS_TYPE 1:ローカル 0:Studio Accessアップロード時と同じ

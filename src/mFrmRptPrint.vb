@@ -16,7 +16,8 @@ Public Class mFrmRptPrint
 
     Public Sub New()
         Text = "印刷プレビュー"
-        WindowState = FormWindowState.Maximized
+        StartPosition = FormStartPosition.Manual
+        Bounds = Screen.PrimaryScreen.WorkingArea
         KeyPreview = True
         mDoc.DefaultPageSettings.Landscape = True
         AddHandler mDoc.PrintPage, AddressOf Doc_PrintPage
@@ -39,7 +40,10 @@ Public Class mFrmRptPrint
     Private Sub Doc_PrintPage(sender As Object, e As PrintPageEventArgs)
         If File.Exists(FncImageFile()) Then
             Using img As Image = Image.FromFile(FncImageFile())
-                e.Graphics.DrawImage(img, FncFit(img.Width, img.Height, e.MarginBounds))
+                ' Within the page as drawn: a preview may lay the landscape margins on an upright page.
+                Dim bounds As RectangleF = e.MarginBounds
+                If Not e.Graphics.VisibleClipBounds.IsEmpty Then bounds.Intersect(e.Graphics.VisibleClipBounds)
+                e.Graphics.DrawImage(img, FncFit(img.Width, img.Height, bounds))
             End Using
         End If
         e.HasMorePages = False
@@ -65,7 +69,10 @@ Public Class mFrmRptPrint
         MyBase.OnLoad(e)
         Select Case gintPrintType
             Case 1
-                Controls.Add(New PrintPreviewControl With {.Document = mDoc, .Dock = DockStyle.Fill, .Zoom = 0.6})
+                Controls.Add(New PrintPreviewControl With {.Document = mDoc, .Dock = DockStyle.Fill})
+                Dim btnClose As New Button With {.Text = "F1 閉じる", .Dock = DockStyle.Top}
+                AddHandler btnClose.Click, Sub() Close()
+                Controls.Add(btnClose)
             Case 2
                 If Len(Trim(gstrPrinterNm)) > 0 Then mDoc.PrinterSettings.PrinterName = gstrPrinterNm
                 mDoc.PrintController = New StandardPrintController
