@@ -21,6 +21,7 @@ Namespace cntFkeyPanel
         Private ReadOnly mPbar As New ProgressBar
 
         Public Sub New()
+            SuspendLayout()
             BackColor = Color.Gainsboro
             mlblMsg.ForeColor = Color.Red
             mlblMsg.AutoSize = False
@@ -33,10 +34,11 @@ Namespace cntFkeyPanel
                 Controls.Add(mbtnKey(i))
             Next
             mcntFP_Init()
+            ResumeLayout()
         End Sub
 
-        Protected Overrides Sub OnSizeChanged(e As EventArgs)
-            MyBase.OnSizeChanged(e)
+        Protected Overrides Sub OnLayout(e As LayoutEventArgs)
+            MyBase.OnLayout(e)
             Dim w As Integer = (Width - 8) \ 12
             Dim h As Integer = Math.Min((Height - 24) \ 2, 29)
             For i As Integer = 1 To 24

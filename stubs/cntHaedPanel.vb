@@ -13,6 +13,7 @@ Namespace cntHaedPanel
         Private ReadOnly mlblPrinter As New Label
 
         Public Sub New()
+            SuspendLayout()
             BackColor = Color.Navy
             For Each lbl As Label In {mlblPgm, mlblTitle, mlblInfo, mlblPrinter}
                 lbl.ForeColor = Color.White
@@ -23,10 +24,11 @@ Namespace cntHaedPanel
             mlblTitle.TextAlign = ContentAlignment.MiddleCenter
             mlblPrinter.TextAlign = ContentAlignment.TopRight
             mcntHP_Init()
+            ResumeLayout()
         End Sub
 
-        Protected Overrides Sub OnSizeChanged(e As EventArgs)
-            MyBase.OnSizeChanged(e)
+        Protected Overrides Sub OnLayout(e As LayoutEventArgs)
+            MyBase.OnLayout(e)
             Dim h As Integer = Height \ 4
             mlblPgm.SetBounds(4, 2, Width \ 3, h)
             mlblPrinter.SetBounds(Width * 2 \ 3 - 4, 2, Width \ 3, h)
