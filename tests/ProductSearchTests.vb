@@ -6,11 +6,6 @@ Public Class ProductSearchTests
         Return Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) TypeOf f Is frmSYOHN_get.mFrmSYOHN_Get AndAlso f.Visible)
     End Function
 
-    Private Shared Sub PressKey(frm As Form, key As Keys)
-        GetType(Form).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-            Invoke(frm, {New KeyEventArgs(key)})
-    End Sub
-
     <Fact>
     Public Sub F11_ChoosingPutsCodeInProduct_CalendarShowsName_EscKeepsIt()
         Dim runner As New ProgramRunner
@@ -32,7 +27,7 @@ Public Class ProductSearchTests
                 Assert.DoesNotContain(lst.Items.Cast(Of String), Function(line) line.Contains("Tシャツ"))
                 dlg.Controls.OfType(Of TextBox).Single().Text = "チョコ"
                 Assert.Equal({"4901000000035  チョコレート"}, lst.Items.Cast(Of String))
-                PressKey(dlg, Keys.Enter)
+                ProgramRunner.PressKey(dlg, Keys.Enter)
             End Sub)
         runner.Then_(Function() SearchDialog() Is Nothing).Do_(
             Sub() Assert.Equal("4901000000035", gFrmプリント範囲.txt商品From.Text)).Key(12)
@@ -47,7 +42,7 @@ Public Class ProductSearchTests
             Sub()
                 Dim dlg As Form = SearchDialog()
                 Assert.Equal(3, dlg.Controls.OfType(Of ListBox).Single().Items.Count)
-                PressKey(dlg, Keys.Escape)
+                ProgramRunner.PressKey(dlg, Keys.Escape)
             End Sub)
         runner.Then_(Function() SearchDialog() Is Nothing).Do_(
             Sub() Assert.Equal("4901000000035", gFrmプリント範囲.txt商品From.Text)).Key(1)

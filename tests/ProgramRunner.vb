@@ -44,6 +44,12 @@ Public Class ProgramRunner
         Return Do_(Sub() gFrmプリント範囲.CntFP.cntFkey_Down_Chk(n))
     End Function
 
+    ''' <summary>A key on a form, as its key handling (KeyPreview) gets it.</summary>
+    Public Shared Sub PressKey(frm As Form, key As Keys)
+        GetType(Form).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Invoke(frm, {New KeyEventArgs(key)})
+    End Sub
+
     ''' <summary>Waits until a message box has come up and been closed, and hands on its text.</summary>
     Public Function Message(check As Action(Of String)) As ProgramRunner
         Then_(Function() Messages.Count > mintMessagesRead)

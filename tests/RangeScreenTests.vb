@@ -2,12 +2,6 @@
 <Collection("Program")>
 Public Class RangeScreenTests
 
-    ''' <summary>Enter on the range screen, as its key handling gets it.</summary>
-    Private Shared Sub PressEnter()
-        GetType(Form).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-            Invoke(gFrmプリント範囲, {New KeyEventArgs(Keys.Enter)})
-    End Sub
-
     <Fact>
     Public Sub Choices_ProductShowsProductAndF11_CalendarAndClosingDaySetTitleAndStartDates()
         Dim runner As New ProgramRunner
@@ -36,9 +30,9 @@ Public Class RangeScreenTests
                     ' A new 基準年月, then Enter twice: leaving 開始日 makes both dates follow it.
                     .txt年月From.Focus()
                     .txt年月From.Text = "2025/07"
-                    PressEnter()
+                    ProgramRunner.PressKey(gFrmプリント範囲, Keys.Enter)
                     Assert.Same(.txt日付From, .ActiveControl)
-                    PressEnter()
+                    ProgramRunner.PressKey(gFrmプリント範囲, Keys.Enter)
                     Assert.Equal("2025/06/21", .txt日付From.Text)
                     Assert.Equal("2024/06/21", .txt年月日From.Text)
                 End With

@@ -9,8 +9,7 @@ Public Class SettingsTests
     ''' <summary>Types the password into the dialog and presses Enter.</summary>
     Private Shared Sub EnterPassword(text As String)
         gobjPassWord.Controls.OfType(Of TextBox).Single().Text = text
-        GetType(Form).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-            Invoke(gobjPassWord, {New KeyEventArgs(Keys.Enter)})
+        ProgramRunner.PressKey(gobjPassWord, Keys.Enter)
     End Sub
 
     <Fact>
