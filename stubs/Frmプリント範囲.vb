@@ -190,7 +190,8 @@ Namespace Frmプリント範囲
             If cbo IsNot Nothing Then
                 cbo.DropDownStyle = ComboBoxStyle.DropDownList
                 cbo.TabStop = False
-                AddHandler cbo.DropDown, Sub() sub一覧作成(item)
+                ' Filled when the box is entered: Mono sizes the list before DropDown is raised.
+                AddHandler cbo.Enter, Sub() sub一覧作成(item)
                 AddHandler cbo.SelectionChangeCommitted,
                     Sub()
                         If cbo.SelectedItem Is Nothing Then Exit Sub
