@@ -2116,15 +2116,33 @@ Public Class mFrmH2182MT
 
     Private Sub subScreenImage_Get()
 
-        ' Alt+PrintScreen puts an image of the active window on the clipboard. If no bitmap is
-        ' there (or nothing at all, as under X11), nothing is saved and an earlier
-        ' ScreenImage.bmp stays.
-        SendKeys.SendWait("%{PRTSC}")
+        Dim bmp As System.Drawing.Bitmap = Nothing
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            ' Mono has neither Alt+PrintScreen nor a bitmap on the clipboard: the active window's
+            ' client area is copied from the screen. Without a window manager no form is active;
+            ' then the last visible form is taken, which is the calendar when F5/F6/F7 act.
+            Dim frm As Form = Form.ActiveForm
+            If frm Is Nothing Then
+                For Each f As Form In Application.OpenForms
+                    If f.Visible Then frm = f
+                Next
+            End If
+            Dim rect As Rectangle = frm.RectangleToScreen(frm.ClientRectangle)
+            bmp = New Bitmap(rect.Width, rect.Height)
+            Using g As Graphics = Graphics.FromImage(bmp)
+                g.CopyFromScreen(rect.Location, Point.Empty, rect.Size)
+            End Using
+        Else
+            ' Alt+PrintScreen puts an image of the active window on the clipboard. If no bitmap is
+            ' there, nothing is saved and an earlier ScreenImage.bmp stays.
+            SendKeys.SendWait("%{PRTSC}")
 
-        Dim data As IDataObject = Clipboard.GetDataObject()
-        If data IsNot Nothing AndAlso data.GetDataPresent(System.Windows.Forms.DataFormats.Bitmap) Then
-            Dim bmp As System.Drawing.Bitmap
-            bmp = data.GetData(System.Windows.Forms.DataFormats.Bitmap)
+            Dim data As IDataObject = Clipboard.GetDataObject()
+            If data IsNot Nothing AndAlso data.GetDataPresent(System.Windows.Forms.DataFormats.Bitmap) Then
+                bmp = data.GetData(System.Windows.Forms.DataFormats.Bitmap)
+            End If
+        End If
+        If bmp IsNot Nothing Then
             'gintSYS_TYPE 1:ローカル 0:Studio Accessアップロード時と同じ
             If gobjCommDB.gintSYS_TYPE = 0 Then
                 'ユーザー階層を外して保存する

@@ -73,15 +73,24 @@ Public Class mFrmRptPrint
                 Dim btnClose As New Button With {.Text = "F1 閉じる", .Dock = DockStyle.Top}
                 AddHandler btnClose.Click, Sub() Close()
                 Controls.Add(btnClose)
+                ' Mono shows a status dialog while it draws the preview, and its keys keep going to
+                ' that dialog after it has closed: the button takes the focus back afterwards.
+                AddHandler mDoc.EndPrint, Sub() BeginInvoke(New MethodInvoker(Sub() btnClose.Focus()))
             Case 2
                 If Len(Trim(gstrPrinterNm)) > 0 Then mDoc.PrinterSettings.PrinterName = gstrPrinterNm
                 mDoc.PrintController = New StandardPrintController
                 mDoc.Print()
-                BeginInvoke(New MethodInvoker(AddressOf Close))
+                BeginInvoke(New MethodInvoker(AddressOf subEnd))
             Case 3
                 subPDF出力()
-                BeginInvoke(New MethodInvoker(AddressOf Close))
+                BeginInvoke(New MethodInvoker(AddressOf subEnd))
         End Select
+    End Sub
+
+    ''' <summary>Ends the dialog by its result: under a window manager Mono ignores Close on a
+    ''' dialog that is opened from another dialog.</summary>
+    Private Sub subEnd()
+        DialogResult = DialogResult.OK
     End Sub
 
     Protected Overrides Sub OnKeyDown(e As KeyEventArgs)

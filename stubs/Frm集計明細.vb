@@ -56,7 +56,9 @@ Namespace Frm集計明細
             MyBase.OnVisibleChanged(e)
             If Not Visible Then Exit Sub
             sub集計()
-            BeginInvoke(New MethodInvoker(AddressOf Close))
+            ' Ending the dialog by its result: under a window manager Mono ignores Close on a
+            ' dialog that is opened from another dialog.
+            BeginInvoke(New MethodInvoker(Sub() DialogResult = DialogResult.OK))
         End Sub
 
         Private Sub sub集計()

@@ -20,12 +20,10 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub F7_WritesOnePagePdfWithScreenImage_CancelWritesNothingAndShowsMessage21()
+    Public Sub F7_WritesOnePagePdfWithTheCalendarsImage_CancelWritesNothingAndShowsMessage21()
         Dim pdfFile As String = Path.Combine(Path.GetTempPath(), "H2182MT_test.PDF")
         File.Delete(pdfFile)
-        Using bmp As New Bitmap(40, 30)
-            bmp.Save("ScreenImage.bmp", Imaging.ImageFormat.Bmp)
-        End Using
+        File.Delete("ScreenImage.bmp")
         Dim runner As New ProgramRunner
         runner.Then_(Function() gFrmプリント範囲.Visible).Do_(
             Sub()
@@ -40,6 +38,14 @@ Public Class ReportTests
                 Dim pdf As String = Text.Encoding.GetEncoding("ISO-8859-1").GetString(File.ReadAllBytes(pdfFile))
                 Assert.Single(Text.RegularExpressions.Regex.Matches(pdf, "/Type\s*/Page(?!s)"))
                 Assert.Matches("/Subtype\s*/Image", pdf)
+                ' The image is the calendar as on the screen: its client size, its navy header.
+                Dim size As Size = Frmカレンダー.ClientSize
+                Assert.Matches("/Width\s+" & size.Width & "\b", pdf)
+                Assert.Matches("/Height\s+" & size.Height & "\b", pdf)
+                Using bmp As New Bitmap("ScreenImage.bmp")
+                    Dim header As Point = Frmカレンダー.CntHP.Location
+                    Assert.Equal(Frmカレンダー.CntHP.BackColor.ToArgb(), bmp.GetPixel(header.X + 1, header.Y + 1).ToArgb())
+                End Using
                 File.Delete(pdfFile)
                 Frmカレンダー.CntFP.cntFkey_Down_Chk(7)
             End Sub)
