@@ -87,8 +87,8 @@ Public Class mFrmRptPrint
         End Select
     End Sub
 
-    ''' <summary>Ends the dialog by its result: under a window manager Mono ignores Close on a
-    ''' dialog that is opened from another dialog.</summary>
+    ''' <summary>Ends the dialog by its result: under a window manager Mono ignores a Close that
+    ''' comes right after a dialog opened from another dialog is shown.</summary>
     Private Sub subEnd()
         DialogResult = DialogResult.OK
     End Sub

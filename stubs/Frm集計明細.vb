@@ -56,8 +56,8 @@ Namespace Frm集計明細
             MyBase.OnVisibleChanged(e)
             If Not Visible Then Exit Sub
             sub集計()
-            ' Ending the dialog by its result: under a window manager Mono ignores Close on a
-            ' dialog that is opened from another dialog.
+            ' Ending the dialog by its result: under a window manager Mono ignores a Close that
+            ' comes right after a dialog opened from another dialog is shown.
             BeginInvoke(New MethodInvoker(Sub() DialogResult = DialogResult.OK))
         End Sub
 
