@@ -6,14 +6,17 @@ cd "$(dirname "$0")"
 bash setup.sh
 # The printer is a device: when none is set up, CUPS's virtual PDF printer stands in as the
 # default printer, so that F5 and F6 work; each job lands as a PDF in ~/PDF.
-if command -v cupsd >/dev/null; then pgrep -x cupsd >/dev/null || cupsd; fi
+start_cups() {
+  pgrep -x cupsd >/dev/null || cupsd
+  for _ in $(seq 20); do lpstat -r 2>/dev/null | grep -q 'scheduler is running' && break; sleep 0.5; done
+}
+if command -v cupsd >/dev/null; then start_cups; fi
 if ! lpstat -p 2>/dev/null | grep -q '^printer'; then
   if [ ! -e /usr/lib/cups/backend/cups-pdf ]; then
     apt-get update
     DEBIAN_FRONTEND=noninteractive apt-get install -y cups printer-driver-cups-pdf
   fi
-  pgrep -x cupsd >/dev/null || cupsd
-  for _ in $(seq 20); do lpstat -r >/dev/null 2>&1 && break; sleep 0.5; done
+  start_cups
   lpadmin -p PDF -v cups-pdf:/ -E -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd
   lpadmin -d PDF
 fi
