@@ -213,7 +213,7 @@ Partial Public Class FrmH2182MT_カレンダー
                     ' Boxes are numbered row by row: box = (row - 1) * 7 + column. Rows past the
                     ' bound check are skipped.
                     mintBox_No = ((mintLoop - 1) * 7) + intPos
-                    If mintBox_No < 37 Then
+                    If mintBox_No <= 37 Then
                         lblDay(mintBox_No).ForeColor = Color.Red
                         lblBox(mintBox_No).BackColor = Color.BlanchedAlmond
                         lblDay(mintBox_No).BackColor = Color.BlanchedAlmond
@@ -245,7 +245,7 @@ Partial Public Class FrmH2182MT_カレンダー
                 lblYoubi(intPos).Tag = 7
                 For mintLoop = 1 To 6
                     mintBox_No = ((mintLoop - 1) * 7) + intPos
-                    If mintBox_No < 37 Then
+                    If mintBox_No <= 37 Then
                         lblDay(mintBox_No).ForeColor = Color.DodgerBlue
                         lblBox(mintBox_No).BackColor = Color.LightBlue
                         lblDay(mintBox_No).BackColor = Color.LightBlue

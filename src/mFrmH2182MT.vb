@@ -1844,6 +1844,7 @@ Public Class mFrmH2182MT
                     '履歴データGetflag on
                     .gPara明細(1).blnGetFlag = True                    '客数
                     .gPara明細(4).blnGetFlag = True                    '売上数量
+                    .gPara明細(7).blnGetFlag = True                    '売上金額
 
                     .ShowDialog()
                     'データテーブルの作成
@@ -2151,6 +2152,7 @@ Public Class mFrmH2182MT
                 'ローカル用ユーザー階層を設定
                 bmp.Save("LOCALUSER\" & gobjCommDB.gstrUSER_ID & "\ScreenImage.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
             End If
+            bmp.Dispose()
         End If
 
     End Sub

@@ -64,7 +64,9 @@ Namespace Frm集計明細
         Private Sub sub集計()
             Dim strSql As String = "SELECT" & gParaヒント(4).strHinto & " ymd AS ""GDATE"""
             If gPara取得(51).blnGetFlag Then
-                strSql &= ", SUM(kosu) AS ""URIALL_KOSU"", SUM(urkei) AS ""URIALL_URKEI"", SUM(sori) AS ""URIALL_SORI"""
+                ' Quantity and amount are summed only when gPara明細(4) and (7) ask for them; else 0.
+                strSql &= ", " & If(gPara明細(4).blnGetFlag, "SUM(kosu)", "0") & " AS ""URIALL_KOSU"", " &
+                    If(gPara明細(7).blnGetFlag, "SUM(urkei)", "0") & " AS ""URIALL_URKEI"", SUM(sori) AS ""URIALL_SORI"""
             End If
             If gPara取得(39).blnGetFlag Then strSql &= ", SUM(kyaku) AS ""KYAKU_KSUU"""
             strSql &= " FROM urtzm WHERE TRUE"

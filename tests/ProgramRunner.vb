@@ -66,7 +66,8 @@ Public Class ProgramRunner
         th.Start()
         If Not th.Join(intSeconds * 1000) Then
             th.Abort()
-            Throw New TimeoutException("The program did not end; steps left: " & mSteps.Count & "; messages: " & String.Join(" / ", Messages))
+            Throw New TimeoutException("The program did not end; steps left: " & mSteps.Count & "; messages: " & String.Join(" / ", Messages) &
+                                        If(mError Is Nothing, "", "; error: " & mError.Message))
         End If
         If mError IsNot Nothing Then Throw New Exception("A step failed: " & mError.Message, mError)
         Assert.True(mSteps.Count = 0, "The program ended with " & mSteps.Count & " steps left; messages: " & String.Join(" / ", Messages))
