@@ -8,6 +8,11 @@ if ! ls /usr/lib/postgresql/*/bin/postgres >/dev/null 2>&1; then
 fi
 ver=$(ls /usr/lib/postgresql | sort -V | tail -n 1)
 pg_lsclusters -h | grep -q "^$ver main" || pg_createcluster "$ver" main
+# A socket lock left by a postgres that no longer runs (a restored machine) blocks the start
+# when its PID now belongs to another process: drop it unless that PID is a postgres.
+lock=/var/run/postgresql/.s.PGSQL.$(pg_conftool -s "$ver" main show port).lock
+pid=$(head -n 1 "$lock" 2>/dev/null || true)
+if [ -n "$pid" ] && [ "$(cat "/proc/$pid/comm" 2>/dev/null)" != postgres ]; then rm -f "$lock"; fi
 pg_ctlcluster "$ver" main start 2>/dev/null || pg_ctlcluster "$ver" main status >/dev/null
 cd /tmp
 su postgres -c "psql -qtc \"SELECT 1 FROM pg_roles WHERE rolname = 'h2182mt'\"" | grep -q 1 ||
