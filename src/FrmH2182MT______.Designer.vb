@@ -10,7 +10,7 @@ Partial Class FrmH2182MT_カレンダー
         'lblBox15
         '
         lblBox15.Size = New System.Drawing.Size(108, 69)
-        lblBox15.TabIndex = C_F実行
+        lblBox15.TabIndex = 12
         '
         'lblDay8
         '
@@ -72,7 +72,7 @@ Partial Class FrmH2182MT_カレンダー
         lblBox8.BackColor = System.Drawing.Color.White
         lblBox8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         lblBox8.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        lblBox8.Location = New System.Drawing.Point(C_F実行, 105)
+        lblBox8.Location = New System.Drawing.Point(12, 105)
         lblBox8.Name = "lblBox8"
         lblBox8.Size = New System.Drawing.Size(108, 69)
         lblBox8.TabIndex = 6
@@ -126,7 +126,7 @@ Partial Class FrmH2182MT_カレンダー
         lblBox1.BackColor = System.Drawing.Color.White
         lblBox1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         lblBox1.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        lblBox1.Location = New System.Drawing.Point(C_F実行, 36)
+        lblBox1.Location = New System.Drawing.Point(12, 36)
         lblBox1.Name = "lblBox1"
         lblBox1.Size = New System.Drawing.Size(108, 69)
         lblBox1.TabIndex = 0

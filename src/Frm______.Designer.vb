@@ -590,7 +590,7 @@ Partial Class FrmH2182MT_カレンダー
         lblKosu1.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         lblKosu1.Location = New System.Drawing.Point(64, 56)
         lblKosu1.Name = "lblKosu1"
-        lblKosu1.Size = New System.Drawing.Size(52, C_F実行)
+        lblKosu1.Size = New System.Drawing.Size(52, 12)
         lblKosu1.TabIndex = 2
         lblKosu1.Text = "12345"
         lblKosu1.TextAlign = System.Drawing.ContentAlignment.MiddleRight

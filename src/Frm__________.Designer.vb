@@ -392,7 +392,7 @@ Partial Class FrmH2182MT_カレンダー
         Me.lblYoubi4.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.lblYoubi4.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblYoubi4.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblYoubi4.Location = New System.Drawing.Point(336, C_F実行)
+        Me.lblYoubi4.Location = New System.Drawing.Point(336, 12)
         Me.lblYoubi4.Name = "lblYoubi4"
         Me.lblYoubi4.Size = New System.Drawing.Size(108, 24)
         Me.lblYoubi4.TabIndex = 132
@@ -779,7 +779,7 @@ Partial Class FrmH2182MT_カレンダー
         Me.lblYoubi3.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.lblYoubi3.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblYoubi3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblYoubi3.Location = New System.Drawing.Point(228, C_F実行)
+        Me.lblYoubi3.Location = New System.Drawing.Point(228, 12)
         Me.lblYoubi3.Name = "lblYoubi3"
         Me.lblYoubi3.Size = New System.Drawing.Size(108, 24)
         Me.lblYoubi3.TabIndex = 95

@@ -29,28 +29,28 @@ Partial Public Class FrmH2182MT_カレンダー
         Call CntHP.mcntHP_Disp()    'ヘッダー表示
         CntFP.mcntFPintF_FUNC(0) = True
         '閉じる（戻る）
-        CntFP.mcntFPintF_FUNC(1) = True
-        CntFP.mcntFPstrL_NAME(1) = "F1"
-        CntFP.mcntFPstrB_NAME(1) = "戻る"
-        CntFP.mcntFPcolBColor(1) = Color.LightCoral
-        CntFP.mcntFPcolFColor(1) = Color.Black
-        CntFP.mcntFPintF_FUNC(5) = True
-        CntFP.mcntFPstrL_NAME(5) = "F5"
-        CntFP.mcntFPstrB_NAME(5) = "表示"
-        CntFP.mcntFPcolBColor(5) = gcolB表示
-        CntFP.mcntFPcolFColor(5) = gcolF表示
+        CntFP.mcntFPintF_FUNC(C_F終了) = True
+        CntFP.mcntFPstrL_NAME(C_F終了) = "F1"
+        CntFP.mcntFPstrB_NAME(C_F終了) = "戻る"
+        CntFP.mcntFPcolBColor(C_F終了) = Color.LightCoral
+        CntFP.mcntFPcolFColor(C_F終了) = Color.Black
+        CntFP.mcntFPintF_FUNC(C_F印刷) = True
+        CntFP.mcntFPstrL_NAME(C_F印刷) = "F5"
+        CntFP.mcntFPstrB_NAME(C_F印刷) = "表示"
+        CntFP.mcntFPcolBColor(C_F印刷) = gcolB表示
+        CntFP.mcntFPcolFColor(C_F印刷) = gcolF表示
 
-        CntFP.mcntFPintF_FUNC(6) = True
-        CntFP.mcntFPstrL_NAME(6) = "F6"
-        CntFP.mcntFPstrB_NAME(6) = "即印字"
-        CntFP.mcntFPcolBColor(6) = gcolB即印字
-        CntFP.mcntFPcolFColor(6) = gcolF即印字
+        CntFP.mcntFPintF_FUNC(C_F即印刷) = True
+        CntFP.mcntFPstrL_NAME(C_F即印刷) = "F6"
+        CntFP.mcntFPstrB_NAME(C_F即印刷) = "即印字"
+        CntFP.mcntFPcolBColor(C_F即印刷) = gcolB即印字
+        CntFP.mcntFPcolFColor(C_F即印刷) = gcolF即印字
 
-        CntFP.mcntFPintF_FUNC(7) = True
-        CntFP.mcntFPstrL_NAME(7) = "F7"
-        CntFP.mcntFPstrB_NAME(7) = "ＰＤＦ"
-        CntFP.mcntFPcolBColor(7) = gcolBＰＤＦ
-        CntFP.mcntFPcolFColor(7) = gcolFＰＤＦ
+        CntFP.mcntFPintF_FUNC(C_FＰＤＦ) = True
+        CntFP.mcntFPstrL_NAME(C_FＰＤＦ) = "F7"
+        CntFP.mcntFPstrB_NAME(C_FＰＤＦ) = "ＰＤＦ"
+        CntFP.mcntFPcolBColor(C_FＰＤＦ) = gcolBＰＤＦ
+        CntFP.mcntFPcolFColor(C_FＰＤＦ) = gcolFＰＤＦ
 
         ' Flags 1..24 are copied so Fkey matches the footer's enabled keys.
         For mintLOOP = 1 To 24
@@ -92,17 +92,17 @@ Partial Public Class FrmH2182MT_カレンダー
         ' F5, F6 and F7 only pass their key number to the parent, which does the display, print or
         ' PDF work. F1 closes the form.
         Select Case e
-            Case 1                      'Ｆキー[F1]→閉じるの時
+            Case C_F終了                'Ｆキー[F1]→閉じるの時
                 Me.Close()
-            Case 6
+            Case C_F即印刷
                 '親フォームに番号渡し
-                RaiseEvent Frmプリント範囲_Out(6)
-            Case 5
-                RaiseEvent Frmプリント範囲_Out(5)
+                RaiseEvent Frmプリント範囲_Out(C_F即印刷)
+            Case C_F印刷
+                RaiseEvent Frmプリント範囲_Out(C_F印刷)
                 '親フォームに番号渡し
-            Case 7
+            Case C_FＰＤＦ
                 '親フォームに番号渡し
-                RaiseEvent Frmプリント範囲_Out(7)
+                RaiseEvent Frmプリント範囲_Out(C_FＰＤＦ)
             Case Else
         End Select
         e = 0

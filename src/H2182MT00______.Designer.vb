@@ -126,7 +126,7 @@ Partial Class FrmH2182MT_カレンダー
         Me.Label3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Label3.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label3.ForeColor = System.Drawing.Color.White
-        Me.Label3.Location = New System.Drawing.Point(768, C_F実行)
+        Me.Label3.Location = New System.Drawing.Point(768, 12)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(216, 24)
         Me.Label3.TabIndex = 267
@@ -235,7 +235,7 @@ Partial Class FrmH2182MT_カレンダー
         Me.lblYoubi7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblYoubi7.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblYoubi7.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblYoubi7.Location = New System.Drawing.Point(660, C_F実行)
+        Me.lblYoubi7.Location = New System.Drawing.Point(660, 12)
         Me.lblYoubi7.Name = "lblYoubi7"
         Me.lblYoubi7.Size = New System.Drawing.Size(108, 24)
         Me.lblYoubi7.TabIndex = 243
@@ -622,7 +622,7 @@ Partial Class FrmH2182MT_カレンダー
         Me.lblYoubi6.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.lblYoubi6.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblYoubi6.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblYoubi6.Location = New System.Drawing.Point(552, C_F実行)
+        Me.lblYoubi6.Location = New System.Drawing.Point(552, 12)
         Me.lblYoubi6.Name = "lblYoubi6"
         Me.lblYoubi6.Size = New System.Drawing.Size(108, 24)
         Me.lblYoubi6.TabIndex = 206
@@ -1009,7 +1009,7 @@ Partial Class FrmH2182MT_カレンダー
         Me.lblYoubi5.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.lblYoubi5.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblYoubi5.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblYoubi5.Location = New System.Drawing.Point(444, C_F実行)
+        Me.lblYoubi5.Location = New System.Drawing.Point(444, 12)
         Me.lblYoubi5.Name = "lblYoubi5"
         Me.lblYoubi5.Size = New System.Drawing.Size(108, 24)
         Me.lblYoubi5.TabIndex = 169

@@ -132,7 +132,7 @@ Partial Class FrmH2182MT_カレンダー
         Me.lblYoubi2.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.lblYoubi2.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblYoubi2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblYoubi2.Location = New System.Drawing.Point(120, C_F実行)
+        Me.lblYoubi2.Location = New System.Drawing.Point(120, 12)
         Me.lblYoubi2.Name = "lblYoubi2"
         Me.lblYoubi2.Size = New System.Drawing.Size(108, 24)
         Me.lblYoubi2.TabIndex = 58
@@ -536,7 +536,7 @@ Partial Class FrmH2182MT_カレンダー
         Me.lblYoubi1.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.lblYoubi1.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblYoubi1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblYoubi1.Location = New System.Drawing.Point(C_F実行, C_F実行)
+        Me.lblYoubi1.Location = New System.Drawing.Point(12, 12)
         Me.lblYoubi1.Name = "lblYoubi1"
         Me.lblYoubi1.Size = New System.Drawing.Size(108, 24)
         Me.lblYoubi1.TabIndex = 22
@@ -603,7 +603,7 @@ Partial Class FrmH2182MT_カレンダー
         Me.lblBox36.BackColor = System.Drawing.Color.White
         Me.lblBox36.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblBox36.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.lblBox36.Location = New System.Drawing.Point(C_F実行, 380)
+        Me.lblBox36.Location = New System.Drawing.Point(12, 380)
         Me.lblBox36.Name = "lblBox36"
         Me.lblBox36.Size = New System.Drawing.Size(108, 69)
         Me.lblBox36.TabIndex = 30
@@ -668,7 +668,7 @@ Partial Class FrmH2182MT_カレンダー
         Me.lblBox29.BackColor = System.Drawing.Color.White
         Me.lblBox29.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblBox29.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.lblBox29.Location = New System.Drawing.Point(C_F実行, 311)
+        Me.lblBox29.Location = New System.Drawing.Point(12, 311)
         Me.lblBox29.Name = "lblBox29"
         Me.lblBox29.Size = New System.Drawing.Size(108, 69)
         Me.lblBox29.TabIndex = 24
@@ -733,7 +733,7 @@ Partial Class FrmH2182MT_カレンダー
         Me.lblBox22.BackColor = System.Drawing.Color.White
         Me.lblBox22.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblBox22.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.lblBox22.Location = New System.Drawing.Point(C_F実行, 243)
+        Me.lblBox22.Location = New System.Drawing.Point(12, 243)
         Me.lblBox22.Name = "lblBox22"
         Me.lblBox22.Size = New System.Drawing.Size(108, 69)
         Me.lblBox22.TabIndex = 18
@@ -798,7 +798,7 @@ Partial Class FrmH2182MT_カレンダー
         Me.lblBox15.BackColor = System.Drawing.Color.White
         Me.lblBox15.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblBox15.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.lblBox15.Location = New System.Drawing.Point(C_F実行, 174)
+        Me.lblBox15.Location = New System.Drawing.Point(12, 174)
         Me.lblBox15.Name = "lblBox15"
 
     End Sub

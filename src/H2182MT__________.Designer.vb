@@ -610,7 +610,7 @@ Partial Class FrmH2182MT_カレンダー
         Me.lbl部門.Location = New System.Drawing.Point(506, 114)
         Me.lbl部門.Name = "lbl部門"
         Me.lbl部門.Size = New System.Drawing.Size(88, 20)
-        Me.lbl部門.TabIndex = C_F実行
+        Me.lbl部門.TabIndex = 12
         Me.lbl部門.Text = "部門 :"
         Me.lbl部門.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '

@@ -61,7 +61,7 @@ Public Class FrmH2182MT_設定
         For I_J = 1 To 24
             Fkey(I_J) = CntFP.mcntFPintF_FUNC(I_J)
         Next I_J
-        CntFP.cntsubFP_Disp(F終了)                    ' ファンクションキー表示
+        CntFP.cntsubFP_Disp(1)                          ' ファンクションキー表示
 
         ' Called from Shown, so the header and keys are on screen before the password dialog
         ' opens. On a wrong password the form closes from inside this handler.

@@ -114,9 +114,7 @@ Partial Public Class FrmH2182MT_カレンダー
         lblDay(9) = lblDay9
         lblDay(10) = lblDay10
         lblDay(11) = lblDay11
-        ' C_F実行 must equal 12 here and in the other array routines. Otherwise slot 12 stays
-        ' Nothing and lblDay12 replaces another cell.
-        lblDay(C_F実行) = lblDay12
+        lblDay(12) = lblDay12
         lblDay(13) = lblDay13
         lblDay(14) = lblDay14
         lblDay(15) = lblDay15
@@ -155,7 +153,7 @@ Partial Public Class FrmH2182MT_カレンダー
         lblBox(9) = lblBox9
         lblBox(10) = lblBox10
         lblBox(11) = lblBox11
-        lblBox(C_F実行) = lblBox12
+        lblBox(12) = lblBox12
         lblBox(13) = lblBox13
         lblBox(14) = lblBox14
         lblBox(15) = lblBox15
@@ -194,7 +192,7 @@ Partial Public Class FrmH2182MT_カレンダー
         lblKyaku(9) = lblKyaku9
         lblKyaku(10) = lblKyaku10
         lblKyaku(11) = lblKyaku11
-        lblKyaku(C_F実行) = lblKyaku12
+        lblKyaku(12) = lblKyaku12
         lblKyaku(13) = lblKyaku13
         lblKyaku(14) = lblKyaku14
         lblKyaku(15) = lblKyaku15
@@ -233,7 +231,7 @@ Partial Public Class FrmH2182MT_カレンダー
         lblKosu(9) = lblKosu9
         lblKosu(10) = lblKosu10
         lblKosu(11) = lblKosu11
-        lblKosu(C_F実行) = lblKosu12
+        lblKosu(12) = lblKosu12
         lblKosu(13) = lblKosu13
         lblKosu(14) = lblKosu14
         lblKosu(15) = lblKosu15
@@ -272,7 +270,7 @@ Partial Public Class FrmH2182MT_カレンダー
         lblURKEI(9) = lblUrkei9
         lblURKEI(10) = lblUrkei10
         lblURKEI(11) = lblUrkei11
-        lblURKEI(C_F実行) = lblUrkei12
+        lblURKEI(12) = lblUrkei12
         lblURKEI(13) = lblUrkei13
         lblURKEI(14) = lblUrkei14
         lblURKEI(15) = lblUrkei15
@@ -311,7 +309,7 @@ Partial Public Class FrmH2182MT_カレンダー
         lblSori(9) = lblSori9
         lblSori(10) = lblSori10
         lblSori(11) = lblSori11
-        lblSori(C_F実行) = lblSori12
+        lblSori(12) = lblSori12
         lblSori(13) = lblSori13
         lblSori(14) = lblSori14
         lblSori(15) = lblSori15
@@ -350,7 +348,7 @@ Partial Public Class FrmH2182MT_カレンダー
         lblTenki(9) = lblTenki9
         lblTenki(10) = lblTenki10
         lblTenki(11) = lblTenki11
-        lblTenki(C_F実行) = lblTenki12
+        lblTenki(12) = lblTenki12
         lblTenki(13) = lblTenki13
         lblTenki(14) = lblTenki14
         lblTenki(15) = lblTenki15
@@ -378,8 +376,7 @@ Partial Public Class FrmH2182MT_カレンダー
         lblTenki(37) = lblTenki37
     End Sub
     ''' <summary>
-    ''' The three month arrays share indices 1 to 13, so row n of each belongs together. Row 12 is
-    ''' again filled through C_F実行.
+    ''' The three month arrays share indices 1 to 13, so row n of each belongs together.
     ''' </summary>
     Private Sub sub月間売上配列設定()
         lblMYyyyMm(1) = lblMYyyyMm1
@@ -393,7 +390,7 @@ Partial Public Class FrmH2182MT_カレンダー
         lblMYyyyMm(9) = lblMYyyyMm9
         lblMYyyyMm(10) = lblMYyyyMm10
         lblMYyyyMm(11) = lblMYyyyMm11
-        lblMYyyyMm(C_F実行) = lblMYyyyMm12
+        lblMYyyyMm(12) = lblMYyyyMm12
         lblMYyyyMm(13) = lblMYyyyMm13
         lblMUrkei(1) = lblMUrkei1
         lblMUrkei(2) = lblMUrkei2
@@ -406,7 +403,7 @@ Partial Public Class FrmH2182MT_カレンダー
         lblMUrkei(9) = lblMUrkei9
         lblMUrkei(10) = lblMUrkei10
         lblMUrkei(11) = lblMUrkei11
-        lblMUrkei(C_F実行) = lblMUrkei12
+        lblMUrkei(12) = lblMUrkei12
         lblMUrkei(13) = lblMUrkei13
         lblMKosu(1) = lblMKosu1
         lblMKosu(2) = lblMKosu2
@@ -419,7 +416,7 @@ Partial Public Class FrmH2182MT_カレンダー
         lblMKosu(9) = lblMKosu9
         lblMKosu(10) = lblMKosu10
         lblMKosu(11) = lblMKosu11
-        lblMKosu(C_F実行) = lblMKosu12
+        lblMKosu(12) = lblMKosu12
         lblMKosu(13) = lblMKosu13
     End Sub
 End Class

@@ -44,10 +44,6 @@ Public Class mFrmH2182MT
     Const C_F実行 As Integer = 12
     Const C_F担当 As Integer = 13
     Const C_F設定 As Integer = 17
-    ''' <summary>
-    ''' These values are also used as plain numbers: C_RBN1_2 (32) is the totals slot of
-    ''' udtDay_Data, C_RBN1_3 (33) its clear limit, and C_RBN3_1 (51) the gPara取得 index for totals.
-    ''' </summary>
     Const C_RBN1_1 As Integer = 31
     Const C_RBN1_2 As Integer = 32
     Const C_RBN1_3 As Integer = 33
@@ -617,7 +613,7 @@ Public Class mFrmH2182MT
         Dim strData() As String
         Dim intI As Integer
 
-        gudt項目Data(0).mintHome = C_レポート
+        gudt項目Data(0).mintHome = 14
 
         'タイトル
         strSvrData = mXml画面定義.Xmlタイトル
@@ -627,48 +623,48 @@ Public Class mFrmH2182MT
         '店舗
         strSvrData = mXml画面定義.Xml店舗
         strData = Split(strSvrData, ",")
-        sub各項目定義変換処理(strData, 1)
+        sub各項目定義変換処理(strData, C_店舗)
 
         '年月
         strSvrData = mXml画面定義.Xml年月
         strData = Split(strSvrData, ",")
-        sub各項目定義変換処理(strData, 2)
+        sub各項目定義変換処理(strData, C_年月)
 
         '日付
         strSvrData = mXml画面定義.Xml日付
         strData = Split(strSvrData, ",")
-        sub各項目定義変換処理(strData, 3)
+        sub各項目定義変換処理(strData, C_日付)
 
         '大分類
         strSvrData = mXml画面定義.Xml大分類
         strData = Split(strSvrData, ",")
-        sub各項目定義変換処理(strData, 4)
+        sub各項目定義変換処理(strData, C_大分)
 
         '分類
         strSvrData = mXml画面定義.Xml分類
         strData = Split(strSvrData, ",")
-        sub各項目定義変換処理(strData, 5)
+        sub各項目定義変換処理(strData, C_分類)
 
         '部門
         strSvrData = mXml画面定義.Xml部門
         strData = Split(strSvrData, ",")
-        sub各項目定義変換処理(strData, 6)
+        sub各項目定義変換処理(strData, C_部門)
 
         '仕入先
         strSvrData = mXml画面定義.Xml仕入先
         strData = Split(strSvrData, ",")
-        sub各項目定義変換処理(strData, 7)
+        sub各項目定義変換処理(strData, C_仕入先)
 
 
         'メーカー
         strSvrData = mXml画面定義.Xmlメーカー
         strData = Split(strSvrData, ",")
-        sub各項目定義変換処理(strData, 8)
+        sub各項目定義変換処理(strData, C_メーカー)
 
         '商品
         strSvrData = mXml画面定義.Xml商品
         strData = Split(strSvrData, ",")
-        sub各項目定義変換処理(strData, 9)
+        sub各項目定義変換処理(strData, C_商品)
 
         '得意先
         strSvrData = mXml画面定義.Xml得意先
@@ -678,17 +674,17 @@ Public Class mFrmH2182MT
         '担当者
         strSvrData = mXml画面定義.Xml担当者
         strData = Split(strSvrData, ",")
-        sub各項目定義変換処理(strData, 11)
+        sub各項目定義変換処理(strData, C_担当者)
 
         'クラス
         strSvrData = mXml画面定義.Xmlクラス
         strData = Split(strSvrData, ",")
-        sub各項目定義変換処理(strData, 12)
+        sub各項目定義変換処理(strData, C_クラス)
 
         '委託
         strSvrData = mXml画面定義.Xml委託
         strData = Split(strSvrData, ",")
-        sub各項目定義変換処理(strData, 13)
+        sub各項目定義変換処理(strData, C_委託)
 
         'レポート
         strSvrData = mXml画面定義.Xmlレポート
@@ -708,47 +704,47 @@ Public Class mFrmH2182MT
         'チェック1
         strSvrData = mXml画面定義.Xmlチェック1
         strData = Split(strSvrData, ",")
-        subチェックボックス定義変換処理(strData, 1)
+        subチェックボックス定義変換処理(strData, C_チェック1)
 
         'チェック2
         strSvrData = mXml画面定義.Xmlチェック2
         strData = Split(strSvrData, ",")
-        subチェックボックス定義変換処理(strData, 2)
+        subチェックボックス定義変換処理(strData, C_チェック2)
 
         'ラジオ1
         strSvrData = mXml画面定義.Xmlラジオ1
         strData = Split(strSvrData, ",")
-        subラジオボックス定義変換処理(strData, 1)
+        subラジオボックス定義変換処理(strData, C_ラジオ1)
 
         'ラジオ2
         strSvrData = mXml画面定義.Xmlラジオ2
         strData = Split(strSvrData, ",")
-        subラジオボックス定義変換処理(strData, 2)
+        subラジオボックス定義変換処理(strData, C_ラジオ2)
 
         'ラジオ3
         strSvrData = mXml画面定義.Xmlラジオ3
         strData = Split(strSvrData, ",")
-        subラジオボックス定義変換処理(strData, 3)
+        subラジオボックス定義変換処理(strData, C_ラジオ3)
 
         '帳票ヘッダーA
         strSvrData = mXml画面定義.Xml帳票ヘッダーA
         strData = Split(strSvrData, ",")
-        sub帳票ヘッダー項目定義変換処理(strData, 1)
+        sub帳票ヘッダー項目定義変換処理(strData, C_ヘッダー1)
 
         '帳票ヘッダーB
         strSvrData = mXml画面定義.Xml帳票ヘッダーB
         strData = Split(strSvrData, ",")
-        sub帳票ヘッダー項目定義変換処理(strData, 2)
+        sub帳票ヘッダー項目定義変換処理(strData, C_ヘッダー2)
 
         '帳票ヘッダーC
         strSvrData = mXml画面定義.Xml帳票ヘッダーC
         strData = Split(strSvrData, ",")
-        sub帳票ヘッダー項目定義変換処理(strData, 3)
+        sub帳票ヘッダー項目定義変換処理(strData, C_ヘッダー3)
 
         '帳票ヘッダーD
         strSvrData = mXml画面定義.Xml帳票ヘッダーD
         strData = Split(strSvrData, ",")
-        sub帳票ヘッダー項目定義変換処理(strData, 4)
+        sub帳票ヘッダー項目定義変換処理(strData, C_ヘッダー4)
 
         'プリンター
         gstrPrinterNm = mXml画面定義.Xmlプリンター
@@ -818,17 +814,17 @@ Public Class mFrmH2182MT
             .mstrHeaderNm7 = strData(7)
             .mstrHeaderNm8 = strData(8)
             .mstrHeaderNm9 = strData(9)
-            .mstrHeaderNm10 = strData(C_得意先)
+            .mstrHeaderNm10 = strData(10)
             .mstrHeaderNm11 = strData(11)
             .mstrHeaderNm12 = strData(12)
             .mstrHeaderNm13 = strData(13)
-            .mstrHeaderNm14 = strData(C_レポート)
-            .mstrHeaderNm15 = strData(C_レジ)
+            .mstrHeaderNm14 = strData(14)
+            .mstrHeaderNm15 = strData(15)
             .mstrHeaderNm16 = strData(16)
-            .mstrHeaderNm17 = strData(C_F設定)
+            .mstrHeaderNm17 = strData(17)
             .mstrHeaderNm18 = strData(18)
             .mstrHeaderNm19 = strData(19)
-            .mstrHeaderNm20 = strData(C_年月日)
+            .mstrHeaderNm20 = strData(20)
             .mstrHeaderNm21 = strData(21)
             .mstrHeaderNm22 = strData(22)
             .mstrHeaderNm23 = strData(23)
@@ -867,17 +863,17 @@ Public Class mFrmH2182MT
             .mblnchkNm1Flag = strData(7)
             .mintchkNm1_X = strData(8)
             .mintchkNm1_Y = strData(9)
-            .mstrchkNm1 = strData(C_得意先)
+            .mstrchkNm1 = strData(10)
             .mblnchkNm2Flag = strData(11)
             .mintchkNm2_X = strData(12)
             .mintchkNm2_Y = strData(13)
-            .mstrchkNm2 = strData(C_レポート)
-            .mblnchkNm3Flag = strData(C_レジ)
+            .mstrchkNm2 = strData(14)
+            .mblnchkNm3Flag = strData(15)
             .mintchkNm3_X = strData(16)
-            .mintchkNm3_Y = strData(C_F設定)
+            .mintchkNm3_Y = strData(17)
             .mstrchkNm3 = strData(18)
             .mblnchkNm4Flag = strData(19)
-            .mintchkNm4_X = strData(C_年月日)
+            .mintchkNm4_X = strData(20)
             .mintchkNm4_Y = strData(21)
             .mstrchkNm4 = strData(22)
             .mblnchkNm5Flag = strData(23)
@@ -899,7 +895,7 @@ Public Class mFrmH2182MT
                 .mblnchkNm2_Chk = True
             End If
 
-            If CInt(strData(C_レジ)) = 2 Then
+            If CInt(strData(15)) = 2 Then
                 .mblnchkNm3_Chk = True
             End If
 
@@ -938,17 +934,17 @@ Public Class mFrmH2182MT
             .mblnchkNm1Flag = strData(7)
             .mintchkNm1_X = strData(8)
             .mintchkNm1_Y = strData(9)
-            .mstrchkNm1 = strData(C_得意先)
+            .mstrchkNm1 = strData(10)
             .mblnchkNm2Flag = strData(11)
             .mintchkNm2_X = strData(12)
             .mintchkNm2_Y = strData(13)
-            .mstrchkNm2 = strData(C_レポート)
-            .mblnchkNm3Flag = strData(C_レジ)
+            .mstrchkNm2 = strData(14)
+            .mblnchkNm3Flag = strData(15)
             .mintchkNm3_X = strData(16)
-            .mintchkNm3_Y = strData(C_F設定)
+            .mintchkNm3_Y = strData(17)
             .mstrchkNm3 = strData(18)
             .mblnchkNm4Flag = strData(19)
-            .mintchkNm4_X = strData(C_年月日)
+            .mintchkNm4_X = strData(20)
             .mintchkNm4_Y = strData(21)
             .mstrchkNm4 = strData(22)
             .mblnchkNm5Flag = strData(23)
@@ -967,7 +963,7 @@ Public Class mFrmH2182MT
                 .mblnchkNm1_Chk = True
             ElseIf CInt(strData(11)) = 2 Then
                 .mblnchkNm2_Chk = True
-            ElseIf CInt(strData(C_レジ)) = 2 Then
+            ElseIf CInt(strData(15)) = 2 Then
                 .mblnchkNm3_Chk = True
             ElseIf CInt(strData(19)) = 2 Then
                 .mblnchkNm4_Chk = True
@@ -1008,17 +1004,14 @@ Public Class mFrmH2182MT
             .mintTabStop = strData(7)
             .mintHome = strData(8)
             .mintOrder = strData(9)
-            ' C_得意先 (10), C_レポート (14), C_レジ (15), C_F設定 (17) and C_年月日 (20) stand here only for
-            ' their values as field positions. Changing any of those constants moves the parsed
-            ' field. The header, checkbox and radio parsers use them the same way.
-            .mintNoteFlag = strData(C_得意先)
+            .mintNoteFlag = strData(10)
             .mstrNoteContents = strData(11)
             .mintToTxtFlag = strData(12)
             .mlngInitFrom = strData(13)
-            .mlngInitTo = strData(C_レポート)
-            .mintNnsMaxByte = strData(C_レジ)
+            .mlngInitTo = strData(14)
+            .mintNnsMaxByte = strData(15)
             .mintCopyFlag = strData(16)
-            .mstrMemo1 = strData(C_F設定)
+            .mstrMemo1 = strData(17)
             .mstrMemo2 = strData(18)
         End With
 
@@ -1218,7 +1211,7 @@ Public Class mFrmH2182MT
                         Call sub開始日付_Set(2)
 
                     End If
-                Case 3
+                Case C_ラジオ3
                 Case 4
                 Case 5
             End Select
@@ -1591,10 +1584,9 @@ Public Class mFrmH2182MT
         mintStepCo = 1
         With gFrmプリント範囲
 
-            ' C_F設定 stands here only for the number 17. mintStepCo also ends at 17: it starts at
-            ' 1, is raised four times around the daily queries and twelve times in the month loop,
-            ' and 1 + 4 + 12 = 17.
-            .CntFP.mcntFPintPbar(0) = C_F設定
+            ' mintStepCo ends at 17: it starts at 1, is raised four times around the daily queries
+            ' and twelve times in the month loop, and 1 + 4 + 12 = 17.
+            .CntFP.mcntFPintPbar(0) = 17
             .CntFP.mcntFPintPbar(1) = mintStepCo
             .CntFP.cntsubFP_Disp(6)
 
@@ -1638,7 +1630,7 @@ Public Class mFrmH2182MT
 
                 '表示タイプにより必要な項目のみgetする
                 '4.履歴データ：存在
-                .gPara取得(C_RBN3_1).blnGetFlag = True                    'TOTAL
+                .gPara取得(51).blnGetFlag = True                    'TOTAL
 
                 '履歴データGetflag on
                 .gPara明細(1).blnGetFlag = True                    '客数
@@ -1687,7 +1679,7 @@ Public Class mFrmH2182MT
                 .gPara基本(1).intGroup = C_基本
                 '4.履歴データ：存在
 
-                .gPara取得(C_RBN3_1).blnGetFlag = True                    'TOTAL
+                .gPara取得(51).blnGetFlag = True                    'TOTAL
 
                 '履歴データGetflag on
                 .gPara明細(1).blnGetFlag = True                    '客数
@@ -1839,7 +1831,7 @@ Public Class mFrmH2182MT
 
                     .gPara基本(3).intGroup = C_基本
                     '4.履歴データ：存在
-                    .gPara取得(C_RBN3_1).blnGetFlag = True                    'TOTAL
+                    .gPara取得(51).blnGetFlag = True                    'TOTAL
 
                     '履歴データGetflag on
                     .gPara明細(1).blnGetFlag = True                    '客数
@@ -1875,8 +1867,7 @@ Public Class mFrmH2182MT
             If mdecRec_Cnt = 0 Then
                 'レコード取得失敗メッセージ表示
                 With gobjCommDB
-                    ' C_レジ stands here only as the message number 15.
-                    If .FncGET_MSG(C_レジ, C_レジ) = True Then
+                    If .FncGET_MSG(15, 15) = True Then
                         MsgBox(.mstrMsg_1)
                     End If
                 End With  'gobjCommDB
@@ -1971,7 +1962,7 @@ Public Class mFrmH2182MT
 
         With Frmカレンダー
 
-            ' Day n of the period goes to slot n (1 to 31), and slot C_RBN1_2 (32) collects the
+            ' Day n of the period goes to slot n (1 to 31), and slot 32 collects the
             ' totals over all days. A period must therefore stay within 31 days, or its 32nd day
             ' would land on the totals slot.
             For intI = 0 To gdtbMain.Rows.Count - 1
@@ -1984,20 +1975,20 @@ Public Class mFrmH2182MT
                 .udtDay_Data(intI + 1).lngUrkei = CInt(drRead.Item("URKEI"))
                 .udtDay_Data(intI + 1).intSori = CInt(drRead.Item("SORI"))
 
-                .udtDay_Data(C_RBN1_2).intKyaku = .udtDay_Data(C_RBN1_2).intKyaku + CInt(drRead.Item("KYAKU"))
-                .udtDay_Data(C_RBN1_2).intKosu = .udtDay_Data(C_RBN1_2).intKosu + CInt(drRead.Item("KOSU"))
-                .udtDay_Data(C_RBN1_2).lngUrkei = .udtDay_Data(C_RBN1_2).lngUrkei + CInt(drRead.Item("URKEI"))
-                .udtDay_Data(C_RBN1_2).intSori = .udtDay_Data(C_RBN1_2).intSori + CInt(drRead.Item("SORI"))
+                .udtDay_Data(32).intKyaku = .udtDay_Data(32).intKyaku + CInt(drRead.Item("KYAKU"))
+                .udtDay_Data(32).intKosu = .udtDay_Data(32).intKosu + CInt(drRead.Item("KOSU"))
+                .udtDay_Data(32).lngUrkei = .udtDay_Data(32).lngUrkei + CInt(drRead.Item("URKEI"))
+                .udtDay_Data(32).intSori = .udtDay_Data(32).intSori + CInt(drRead.Item("SORI"))
 
                 .udtDay_Data(intI + 1).intKyakuZ = CInt(drRead.Item("KYAKU_Z"))
                 .udtDay_Data(intI + 1).intKosuZ = CInt(drRead.Item("KOSU_Z"))
                 .udtDay_Data(intI + 1).lngUrkeiZ = CInt(drRead.Item("URKEI_Z"))
                 .udtDay_Data(intI + 1).intSoriZ = CInt(drRead.Item("SORI_Z"))
 
-                .udtDay_Data(C_RBN1_2).intKyakuZ = .udtDay_Data(C_RBN1_2).intKyakuZ + CInt(drRead.Item("KYAKU_Z"))
-                .udtDay_Data(C_RBN1_2).intKosuZ = .udtDay_Data(C_RBN1_2).intKosuZ + CInt(drRead.Item("KOSU_Z"))
-                .udtDay_Data(C_RBN1_2).lngUrkeiZ = .udtDay_Data(C_RBN1_2).lngUrkeiZ + CInt(drRead.Item("URKEI_Z"))
-                .udtDay_Data(C_RBN1_2).intSoriZ = .udtDay_Data(C_RBN1_2).intSoriZ + CInt(drRead.Item("SORI_Z"))
+                .udtDay_Data(32).intKyakuZ = .udtDay_Data(32).intKyakuZ + CInt(drRead.Item("KYAKU_Z"))
+                .udtDay_Data(32).intKosuZ = .udtDay_Data(32).intKosuZ + CInt(drRead.Item("KOSU_Z"))
+                .udtDay_Data(32).lngUrkeiZ = .udtDay_Data(32).lngUrkeiZ + CInt(drRead.Item("URKEI_Z"))
+                .udtDay_Data(32).intSoriZ = .udtDay_Data(32).intSoriZ + CInt(drRead.Item("SORI_Z"))
             Next
         End With
     End Sub
@@ -2056,7 +2047,7 @@ Public Class mFrmH2182MT
                     FrmH2182MT_設定H = New FrmH2182MT_設定
                     FrmH2182MT_設定H.ShowDialog()
                     FrmH2182MT_設定H = Nothing
-                    .CntFP.cntsubFP_Disp(C_F終了)
+                    .CntFP.cntsubFP_Disp(1)
                 Case C_F終了
                     ' The staff number is copied back before closing, so FormClosed writes the
                     ' current one. This form closes itself in Shown once the range form's dialog
@@ -2100,7 +2091,7 @@ Public Class mFrmH2182MT
                             'カレンダー表示
                             Call subカレンダー実行()
 
-                            .CntFP.cntsubFP_Disp(C_F終了)
+                            .CntFP.cntsubFP_Disp(1)
 
                         End If
                     End If
@@ -2171,11 +2162,10 @@ Public Class mFrmH2182MT
                 gint締日 = gobjSystm.mudtSYSTM(0).mintSIME
             End If
 
-            ' mblnERR_On from the range form stops the run with message 17; C_F設定 stands only for
-            ' that number here.
+            ' mblnERR_On from the range form stops the run with message 17.
             If .mblnERR_On Then
                 With gobjCommDB
-                    If .FncGET_MSG(C_F設定, C_F設定) = True Then
+                    If .FncGET_MSG(17, 17) = True Then
                         gFrmプリント範囲.CntFP.mcntFPstrMsg = .mstrMsg_1
                     End If
                 End With  'gobjCommDB
@@ -2196,9 +2186,9 @@ Public Class mFrmH2182MT
 
         With Frmカレンダー
 
-            ' C_RBN1_3 is used here only as the number 33. Slots 1 to 31 for days and slot 32 for
-            ' totals are zeroed, which subDatatable_To_配列 relies on because it adds into slot 32.
-            For intI = 1 To C_RBN1_3
+            ' Slots 1 to 31 for days and slot 32 for totals are zeroed, which subDatatable_To_配列
+            ' relies on because it adds into slot 32.
+            For intI = 1 To 33
 
                 .udtDay_Data(intI).intKyaku = 0
                 .udtDay_Data(intI).intKosu = 0
@@ -2388,7 +2378,7 @@ Public Class mFrmH2182MT
             '入力された項目のチェック
 
             '店舗入力チェック
-            If gudt項目Data(1).mintFlag = 1 Then
+            If gudt項目Data(C_店舗).mintFlag = 1 Then
                 ' With 99999, a range from 0 to 99999 or more drops the store condition, and any
                 ' narrower range filters. Otherwise the configured store is always used, whatever
                 ' was entered.
@@ -2419,7 +2409,7 @@ Public Class mFrmH2182MT
             .gPara基本(1).lngTo = Format(gdtmE_Date, "yyyyMMdd")
 
             If gFrmプリント範囲.rbn1_1.Checked Then
-                If gudt項目Data(6).mintFlag = 1 Then
+                If gudt項目Data(C_部門).mintFlag = 1 Then
                     '部門:どこか入力されている場合
                     If CLng(gFrmプリント範囲.txt部門From.Text) = 0 And CLng(gFrmプリント範囲.txt部門To.Text) >= 9999 Then
                     Else
@@ -2431,7 +2421,7 @@ Public Class mFrmH2182MT
             End If
 
             If gFrmプリント範囲.rbn1_2.Checked Then
-                If gudt項目Data(6).mintFlag = 1 Then
+                If gudt項目Data(C_部門).mintFlag = 1 Then
                     '部門:どこか入力されている場合
                     If CLng(gFrmプリント範囲.txt部門From.Text) = 0 Then
                     Else
@@ -2440,16 +2430,16 @@ Public Class mFrmH2182MT
                         .gPara基本(C_部門).lngTo = CLng(gFrmプリント範囲.txt部門From.Text)
                     End If
                 End If
-                If gudt項目Data(9).mintFlag = 1 Then
+                If gudt項目Data(C_商品).mintFlag = 1 Then
                     '商品:どこか入力されている場合
-                    .gPara基本(C_得意先).blnWhereFlag = True
-                    .gPara基本(C_得意先).lngFrom = CLng(gFrmプリント範囲.txt商品From.Text)
-                    .gPara基本(C_得意先).lngTo = CLng(gFrmプリント範囲.txt商品From.Text)
+                    .gPara基本(10).blnWhereFlag = True
+                    .gPara基本(10).lngFrom = CLng(gFrmプリント範囲.txt商品From.Text)
+                    .gPara基本(10).lngTo = CLng(gFrmプリント範囲.txt商品From.Text)
                 End If
             End If
 
             If gFrmプリント範囲.rbn1_3.Checked Then
-                If gudt項目Data(6).mintFlag = 1 Then
+                If gudt項目Data(C_部門).mintFlag = 1 Then
                     '部門:どこか入力されている場合
                     If CLng(gFrmプリント範囲.txt部門From.Text) = 0 And CLng(gFrmプリント範囲.txt部門To.Text) >= 9999 Then
                     Else
@@ -2458,7 +2448,7 @@ Public Class mFrmH2182MT
                         .gPara基本(C_部門).lngTo = CLng(gFrmプリント範囲.txt部門To.Text)
                     End If
                 End If
-                If gudt項目Data(8).mintFlag = 1 Then
+                If gudt項目Data(C_メーカー).mintFlag = 1 Then
                     'メーカーどこか入力されている場合
                     .gPara基本(C_メーカー).blnWhereFlag = True
                     .gPara基本(C_メーカー).lngFrom = CLng(gFrmプリント範囲.txtメーカーFrom.Text)
@@ -2512,7 +2502,7 @@ Public Class mFrmH2182MT
                     End If
                     gFrmプリント範囲.CntFP.cntsubFP_Disp(5)
                 Case Else
-                    If .FncGET_MSG(C_年月日, C_年月日) = True Then
+                    If .FncGET_MSG(20, 20) = True Then
                         gFrmプリント範囲.CntFP.mcntFPstrMsg = .mstrMsg_1
                     End If
                     gFrmプリント範囲.CntFP.cntsubFP_Disp(5)
