@@ -452,7 +452,6 @@ Public Class mFrmH2182MT
 
         'コマンドラインデータセット＆処理
         Dim udtCommandData() As Frmプリント範囲.mFrmプリント範囲.チェックボックス項目
-        Dim strCommand As String
         Dim intI As Integer
 
         udtCommandData = gFrmプリント範囲.gudtラジオボックス項目Data
@@ -611,7 +610,6 @@ Public Class mFrmH2182MT
         ' mstrCommand, so Command() must be read before it.
         Dim strSvrData As String
         Dim strData() As String
-        Dim intI As Integer
 
         gudt項目Data(0).mintHome = 14
 
@@ -766,7 +764,6 @@ Public Class mFrmH2182MT
     Private Sub subＣｏｍｍａｎｄ項目定義変換処理(ByVal strData() As String)
 
         Dim intI As Integer
-        Dim intData As Integer
 
         ' Part n, counted from 0, goes to slot n + 1, and parts after the fifth are ignored.
         For intI = 0 To strData.GetUpperBound(0)
@@ -1026,8 +1023,6 @@ Public Class mFrmH2182MT
     ''' <param name="e">項目INDEX</param>
     ''' <remarks></remarks>
     Public Sub gFrmプリント範囲_TxtIn(e As Integer)
-        Dim intIndex As Integer
-        intIndex = e
     End Sub
     Public Sub gFrmプリント範囲_ShownGo()
 
@@ -1058,15 +1053,12 @@ Public Class mFrmH2182MT
     Public Sub gFrmプリント範囲_TxtChg(e As Integer)
 
         With gFrmプリント範囲
-            Dim intIndex As Integer
-            intIndex = e
 
         End With  'gFrmプリント
 
 
     End Sub
     Public Sub gFrmプリント範囲_Lost(e As Integer)
-        Dim intIndex As Integer
 
 
         If gFrmプリント範囲 Is Nothing Then
@@ -1078,8 +1070,7 @@ Public Class mFrmH2182MT
             ' mblnChk_Cancel skips only this one lost-focus; it is reset below in every case.
             If .mblnChk_Cancel Then
             Else
-                intIndex = e
-                Select Case intIndex
+                Select Case e
                     ' Leaving item C_日付 (3) re-derives the start date for the mode in effect.
                     Case C_日付
                         If .rbn3_1.Checked = True Then
@@ -1100,7 +1091,6 @@ Public Class mFrmH2182MT
 
 #Region "チェックボックス変更処理"
     Public Sub gFrmプリント範囲_Rbn1Chg(e As Integer)
-        Dim intIndex As Integer
 
         'パラメータで受け取ったインデックスが、
         'プラリントデータのチェックボックスのインデックスと一致している場合のみ表示処理を実行
@@ -1323,7 +1313,6 @@ Public Class mFrmH2182MT
                     objDate.Fnc年月範囲取得()
                     '開始月日付
                     gFrmプリント範囲.txt日付From.Text = Format(objDate.mintStart月日付, "0000/00/00")
-                    ' This clears only the local reference; gobj日付管理 itself is kept.
                     objDate = Nothing
 
             End Select
@@ -1575,9 +1564,7 @@ Public Class mFrmH2182MT
 
         Dim dtmDate As DateTime
         Dim dtmEndDate As DateTime
-        Dim intYyyyMm As Integer
         Dim strSortField As String = "DATE"
-        Dim strFindField As String = "DATE"
         Dim intI As Integer
         Dim dtvSort As DataView
 
@@ -1893,7 +1880,6 @@ Public Class mFrmH2182MT
         ' gint締日 sets the kind of period. It is 99 in calendar mode and the system closing day
         ' otherwise, set by fnc実行条件チェック before each run.
         Dim objDateKanri As cls共通.mCls日付管理
-        Dim dtmDate As DateTime
 
         objDateKanri = gobj日付管理
         With objDateKanri
@@ -1925,13 +1911,12 @@ Public Class mFrmH2182MT
         Dim intI As Integer
         Dim intFrom As Integer
         Dim intTo As Integer
-        Dim dtmDate As DateTime
         Dim dtmZDate As DateTime
 
         intFrom = 0
         ' intTo is the day count minus one, and the loop below includes both ends, so there is one
         ' row per day. 2024/03/01 to 2024/03/31 gives intTo 30 and 31 rows.
-        intTo = CInt(gdtmE_Date.Subtract(gdtmS_Date).Days)
+        intTo = gdtmE_Date.Subtract(gdtmS_Date).Days
         dtmZDate = CDate(gFrmプリント範囲.txt年月日From.Text)
 
         For intI = intFrom To intTo
@@ -2028,8 +2013,6 @@ Public Class mFrmH2182MT
 
 
         Dim intRc As Integer
-        Dim intI As Integer = 0
-        Dim lngCNT As Long
         Dim FrmRptPrintH As mFrmRptPrint
         Dim FrmH2182MT_設定H As FrmH2182MT_設定
 
