@@ -4,10 +4,6 @@ Partial Public Class FrmH2182MT_カレンダー
     'Windows フォーム デザイナーで必要です。
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' VB array bounds are upper indexes, so (33) holds 34 elements, 0 to 33, and every array below
-    ''' likewise has one more slot than its bound.
-    ''' </summary>
     Public udtDay_Data(33) As Ddata
     Public udtMonth_Data(12) As Mdata
     Private Fkey(24) As Boolean
@@ -36,8 +32,6 @@ Partial Public Class FrmH2182MT_カレンダー
     'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Components are released only on an explicit Dispose; during finalization they may
-        ' already be collected.
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If

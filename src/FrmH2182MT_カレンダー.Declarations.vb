@@ -18,10 +18,6 @@ Partial Public Class FrmH2182MT_カレンダー
 
     'Windows フォーム デザイナーで必要です。
 
-    ''' <summary>
-    ''' The lblTenki labels follow the same 1 to 37 numbering as the other grid cells, so a weather
-    ''' value for a cell goes to the label with that cell's number.
-    ''' </summary>
     Friend WithEvents lblTenki1 As System.Windows.Forms.Label
     Friend WithEvents lblTenki17 As System.Windows.Forms.Label
     Friend WithEvents lblTenki16 As System.Windows.Forms.Label
@@ -67,10 +63,6 @@ Partial Public Class FrmH2182MT_カレンダー
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents Label12 As System.Windows.Forms.Label
 
-    ''' <summary>
-    ''' These Public fields start at 0 or Nothing when the form is created, so code that reads them
-    ''' before they are set sees those defaults.
-    ''' </summary>
     Public gstrTitleName As String
     Public gintIni週開始曜日 As Integer
     Public mint期首 As Integer
@@ -83,30 +75,15 @@ Partial Public Class FrmH2182MT_カレンダー
 
     '20150212
 
-    ''' <summary>
-    ''' An unassigned Date field holds Date.MinValue, which is 1 January of year 1. A range check
-    ''' run before both dates are set compares against that value, not against an empty date.
-    ''' </summary>
     Private mdtmS_Date As Date
     Private mdtmE_Date As Date
-    ''' <summary>
-    ''' The field starts at 0, so until it is set it reads as a range of no days.
-    ''' </summary>
     Private mintS_E_DateSa As Integer
 
-    ''' <summary>
-    ''' Both fields start at 0 until they are assigned, so a start and end of 0 is what code sees
-    ''' before any value has been stored.
-    ''' </summary>
     Private mint開始場所 As Integer
     Private mint終了場所 As Integer
 
     ''画面上F-key
     Private Const C_F終了 = 1
-    ''' <summary>
-    ''' Each value is a function-key number, here F1, F3, F5, F6, F7 and F12. The values must stay
-    ''' distinct, because each one stands for a single key.
-    ''' </summary>
     Private Const C_F中止 = 3
     Private Const C_F印刷 = 5
     Private Const C_F即印刷 = 6

@@ -3,9 +3,6 @@ Option Strict On
 
 Public Class FrmH2182MT_設定
 
-    ''' <summary>
-    ''' Indices 1 to 24 mirror the function key flags; slot 0 is not copied.
-    ''' </summary>
     Private Fkey(24) As Boolean            'Fkey配列用
 
     '===================================================================================
@@ -13,9 +10,6 @@ Public Class FrmH2182MT_設定
     '===================================================================================
     Const F終了 As Integer = 1              '終了キー
     Const F中止 As Integer = 3              '中止キー
-    ''' <summary>
-    ''' Key numbers are 1-based, so 12 is what the KeyDown mapping gives for F12.
-    ''' </summary>
     Const F実行 As Integer = 12             '業務処理実行キー
 
 
