@@ -16,7 +16,7 @@ Partial Public Class FrmH2182MT_カレンダー
     '売上データの取得
     ' The same form is shown again for every run, and Shown comes only the first time: the
     ' calendar is filled each time it becomes visible.
-    Private Sub FrmH2182MT_カレンダー_Shown(sender As Object, e As System.EventArgs) Handles MyBase.VisibleChanged
+    Private Sub FrmH2182MT_カレンダー_VisibleChanged(sender As Object, e As System.EventArgs) Handles MyBase.VisibleChanged
         Dim mintLOOP As Integer
         If Not Visible Then Exit Sub
         Call CntHP.mcntHP_Init()    'ヘッダー初期化
