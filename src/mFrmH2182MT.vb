@@ -451,11 +451,6 @@ Public Class mFrmH2182MT
     Private Sub subCommand_処理()
 
         'コマンドラインデータセット＆処理
-        Dim udtCommandData() As Frmプリント範囲.mFrmプリント範囲.チェックボックス項目
-        Dim intI As Integer
-
-        udtCommandData = gFrmプリント範囲.gudtラジオボックス項目Data
-        intI = C_年月
 
     End Sub
 
