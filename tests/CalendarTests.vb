@@ -1,4 +1,4 @@
-''' <summary>F12 実行: the month is aggregated and the calendar opens (issue 3).</summary>
+''' <summary>F12 実行: the month is aggregated and the calendar opens.</summary>
 <Collection("Program")>
 Public Class CalendarTests
 

@@ -1,4 +1,4 @@
-''' <summary>F11 商品検索 through mFrmH2182MT's Sub商品検索 (issue 5).</summary>
+''' <summary>F11 商品検索 through mFrmH2182MT's Sub商品検索.</summary>
 <Collection("Program")>
 Public Class ProductSearchTests
 

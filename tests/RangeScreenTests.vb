@@ -1,4 +1,4 @@
-''' <summary>The range screen's choices and checks as mFrmH2182MT answers them (issue 4).</summary>
+''' <summary>The range screen's choices and checks as mFrmH2182MT answers them.</summary>
 <Collection("Program")>
 Public Class RangeScreenTests
 

@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>Calendar F7 ＰＤＦ through gFrmプリント範囲_Out and the report form (issue 6).</summary>
+''' <summary>Calendar F7 ＰＤＦ through gFrmプリント範囲_Out and the report form.</summary>
 <Collection("Program")>
 Public Class ReportTests
 

@@ -1,4 +1,4 @@
-''' <summary>Shift+F5 設定: the password, then the settings screen (issue 7).</summary>
+''' <summary>Shift+F5 設定: the password, then the settings screen.</summary>
 <Collection("Program")>
 Public Class SettingsTests
 

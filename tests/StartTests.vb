@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>Start and end of the program (issue: build, start, F1 ends it).</summary>
+''' <summary>Start and end of the program.</summary>
 <Collection("Program")>
 Public Class StartTests
 
