@@ -2049,7 +2049,7 @@ Public Class mFrmH2182MT
                 Case C_FＰＤＦ
                     Call subScreenImage_Get()
                     ' The report opens only on status 0; any other status only shows a message.
-                    intRc = subPDFFile_Out()
+                    intRc = fncPDFFile_Out()
                     If intRc = 0 Then
                         gintPrintType = 3
                         FrmRptPrintH.ShowDialog()
@@ -2440,7 +2440,7 @@ Public Class mFrmH2182MT
     End Sub
 
 
-    Private Function subPDFFile_Out() As Integer
+    Private Function fncPDFFile_Out() As Integer
 
         Dim strFileName As String
 
@@ -2462,7 +2462,7 @@ Public Class mFrmH2182MT
 
         With gobjCommDB
             ' Status 0 shows message 29; 1, 2 and any other value show messages 21, 22 and 20.
-            subPDFFile_Out = .mintCSV_Write_Status
+            fncPDFFile_Out = .mintCSV_Write_Status
             Select Case .mintCSV_Write_Status
                 Case 0
                     If .FncGET_MSG(29, 29) = True Then
