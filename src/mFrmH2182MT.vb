@@ -351,16 +351,16 @@ Public Class mFrmH2182MT
             .CntFP.mcntFP_Init()
             'ファンクション/ボタンキー設定
             .CntFP.mcntFPintF_FUNC(0) = True
-            .CntFP.mcntFPintF_FUNC(1) = True
-            .CntFP.mcntFPstrL_NAME(1) = "F1"
-            .CntFP.mcntFPstrB_NAME(1) = "終了"
-            .CntFP.mcntFPcolBColor(1) = Color.LightCoral
-            .CntFP.mcntFPcolFColor(1) = Color.Black
-            .CntFP.mcntFPintF_FUNC(3) = False
-            .CntFP.mcntFPstrL_NAME(3) = "F3"
-            .CntFP.mcntFPstrB_NAME(3) = "中止"
-            .CntFP.mcntFPcolBColor(3) = Color.LightPink
-            .CntFP.mcntFPcolFColor(3) = Color.Red
+            .CntFP.mcntFPintF_FUNC(C_F終了) = True
+            .CntFP.mcntFPstrL_NAME(C_F終了) = "F1"
+            .CntFP.mcntFPstrB_NAME(C_F終了) = "終了"
+            .CntFP.mcntFPcolBColor(C_F終了) = Color.LightCoral
+            .CntFP.mcntFPcolFColor(C_F終了) = Color.Black
+            .CntFP.mcntFPintF_FUNC(C_F中止) = False
+            .CntFP.mcntFPstrL_NAME(C_F中止) = "F3"
+            .CntFP.mcntFPstrB_NAME(C_F中止) = "中止"
+            .CntFP.mcntFPcolBColor(C_F中止) = Color.LightPink
+            .CntFP.mcntFPcolFColor(C_F中止) = Color.Red
             .CntFP.mcntFPintF_FUNC(C_F印刷) = True
             .CntFP.mcntFPstrL_NAME(C_F印刷) = "F5"
             .CntFP.mcntFPstrB_NAME(C_F印刷) = "表示"
